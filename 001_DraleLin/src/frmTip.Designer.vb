@@ -1,4 +1,4 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Public Class frmTip
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Public Class frmTip
     Inherits System.Windows.Forms.Form
 
     'Form remplace la méthode Dispose pour nettoyer la liste des composants.
