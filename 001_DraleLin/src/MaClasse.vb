@@ -100,6 +100,7 @@ Public Class MaClasse
     Function txt_Erreur(ByVal Err As String) As String
 
         Dim Erreur As ResourceManager = New ResourceManager("DraleLin.MsgCommuns", GetType(frmPropos).Assembly)
+        If Erreur.GetString(Err) Is Nothing Then Erreur = New ResourceManager("DraleLin.MsgMaClasse", GetType(frmPropos).Assembly)
         Return Erreur.GetString(Err)
 
     End Function

@@ -360,7 +360,7 @@ Public Class frmPropos
             End If
         Catch ex As Exception
             ' Any failure during the send replaces an earlier warning with this one.
-            strMessage = NomApplication & " " & com.txt_Erreur("msgErrMail")
+            strMessage = NomApplication & " " & txt_Interface("msgErrMail")
         Finally
             If (strMessage <> "") Then
                 MessageBox.Show(strMessage, Me.NomApplication, MessageBoxButtons.OK, MessageBoxIcon.Warning)
