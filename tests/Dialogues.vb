@@ -19,9 +19,14 @@ Module Dialogues
         Return frm
     End Function
 
-    ' Efface l'enregistrement et la date de première utilisation de l'application.
+    ' Efface l'enregistrement et la date de première utilisation de l'application. La clef reste :
+    ' le registre de Mono ne rouvre pas une clef effacée puis recréée avec un "\" final.
     Sub NouvelEssai(ByVal Application As String)
-        Registry.LocalMachine.DeleteSubKeyTree(Cle & Application, False)
+        Using clef As RegistryKey = Registry.LocalMachine.CreateSubKey(Cle & Application)
+            For Each valeur As String In {"PremUtilisation", "NomUtilisateur", "NumEnregistrement"}
+                clef.DeleteValue(valeur, False)
+            Next
+        End Using
     End Sub
 
     ' Texte d'une boîte de message (champ de la MessageBox de Mono), ou titre d'une autre fenêtre.
