@@ -37,21 +37,28 @@ Module Dialogues
     End Function
 
     ' Lance action et répond dans l'ordre à chaque fenêtre modale qu'elle ouvre ; une fenêtre de
-    ' plus est fermée par Annuler. Renvoie le texte de chaque fenêtre vue.
+    ' plus est fermée par Annuler, comme une fenêtre dont la réponse échoue (l'échec est relancé).
+    ' Renvoie le texte de chaque fenêtre vue.
     Function Repondre(ByVal action As Action, ParamArray reponses() As Action(Of Form)) As List(Of String)
         Dim vues As New List(Of Form)
         Dim textes As New List(Of String)
+        Dim echec As Exception = Nothing
         Dim minuterie As New Timer With {.Interval = 100}
         AddHandler minuterie.Tick, Sub()
                                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                             If f.Modal AndAlso f.Visible AndAlso Not vues.Contains(f) Then
                                                 vues.Add(f)
                                                 textes.Add(Texte(f))
-                                                If vues.Count <= reponses.Length Then
-                                                    reponses(vues.Count - 1)(f)
-                                                Else
-                                                    f.DialogResult = DialogResult.Cancel
-                                                End If
+                                                ' Hors de Tick : Mono ne relance pas une minuterie pendant son Tick.
+                                                Dim reponse As Action(Of Form) = If(vues.Count <= reponses.Length, reponses(vues.Count - 1), Annuler)
+                                                f.BeginInvoke(Sub()
+                                                                  Try
+                                                                      reponse(f)
+                                                                  Catch ex As Exception
+                                                                      If echec Is Nothing Then echec = ex
+                                                                      f.DialogResult = DialogResult.Cancel
+                                                                  End Try
+                                                              End Sub)
                                             End If
                                         Next
                                     End Sub
@@ -61,10 +68,12 @@ Module Dialogues
         Finally
             minuterie.Dispose()
         End Try
+        If echec IsNot Nothing Then Throw New Exception("Réponse en échec", echec)
         Return textes
     End Function
 
     ' Réponse : Ok à une boîte de message.
     Public ReadOnly Ok As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
+    Public ReadOnly Annuler As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Cancel
 
 End Module
