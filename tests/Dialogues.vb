@@ -72,7 +72,7 @@ Module Dialogues
         Return textes
     End Function
 
-    ' Réponse : Ok à une boîte de message.
+    ' Réponses : Ok, ou Annuler.
     Public ReadOnly Ok As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
     Public ReadOnly Annuler As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Cancel
 
