@@ -61,7 +61,6 @@ Public Class ProposTests
                                                     End Sub
             serveur.BeginOutputReadLine()
             Threading.Thread.Sleep(1500)
-            Dim confirmation As String = ""
             Dim textes = Repondre(Sub() Commun.APropos(3), Sub(f)
                                                                Dim p = CType(f, frmPropos)
                                                                p.txtDe.Text = "anne@exemple.test"

@@ -20,10 +20,7 @@ Public Class StopCaloriesTests
 
     <Fact>
     Sub Calcul_CourseAPied_ResultatActiviteImageEtVitesse()
-        Using frm As frmBase = Demarrer()
-            frm.rdbH.Checked = True
-            frm.numPoids.Value = 70
-            frm.numDurée.Value = 1.5D
+        Using frm As frmBase = DemarrerHomme70kg1h30()
             frm.cmbSport.SelectedItem = frm.txt_Donnée(13)
             frm.numVitesse.Value = 11
             frm.btnCalcul.PerformClick()
@@ -41,13 +38,19 @@ Public Class StopCaloriesTests
         End Using
     End Sub
 
+    ' frmBase démarrée, pour un homme de 70 kg pendant 1,5 h.
+    Private Function DemarrerHomme70kg1h30() As frmBase
+        Dim frm As frmBase = Demarrer()
+        frm.rdbH.Checked = True
+        frm.numPoids.Value = 70
+        frm.numDurée.Value = 1.5D
+        Return frm
+    End Function
+
     ' Les règles de Calorie, lues dans lblResultat pour 70 kg pendant 1,5 h.
     <Fact>
     Sub Calorie_PaliersVeloSansVitesseEtFemme()
-        Using frm As frmBase = Demarrer()
-            frm.rdbH.Checked = True
-            frm.numPoids.Value = 70
-            frm.numDurée.Value = 1.5D
+        Using frm As frmBase = DemarrerHomme70kg1h30()
             Dim kcal = Function(sport As Integer, vitesse As Decimal) As String
                            frm.cmbSport.SelectedItem = frm.txt_Donnée(sport)
                            frm.numVitesse.Value = vitesse
