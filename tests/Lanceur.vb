@@ -23,6 +23,9 @@ Module Lanceur
             frm.rdbH.Checked = Arguments(3) = "H"
             frm.Location = New Drawing.Point(CInt(Arguments(4)), CInt(Arguments(5)))
         End If
+        ' À la sortie, Mono finalise la liste des activités et retrace son texte avec une police déjà
+        ' libérée : le processus finirait parfois en erreur, après l'enregistrement.
+        GC.SuppressFinalize(frm.cmbSport)
         frm.mnuQuit.PerformClick()
     End Sub
 
