@@ -4,7 +4,7 @@ Imports Microsoft.Win32
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Outils des tests : démarrage de StopCalories comme le fait My.Application, réponses aux
-' fenêtres modales et remise à zéro de l'essai dans le registre.
+' fenêtres modales, remise à zéro de l'essai dans le registre puis retour des valeurs trouvées.
 Module Dialogues
 
     Public Const Cle As String = "Software\GalleLin\"
@@ -19,12 +19,29 @@ Module Dialogues
         Return frm
     End Function
 
-    ' Efface l'enregistrement et la date de première utilisation de l'application. La clef reste :
-    ' le registre de Mono ne rouvre pas une clef effacée puis recréée avec un "\" final.
-    Sub NouvelEssai(ByVal Application As String)
+    ' Efface l'enregistrement et la date de première utilisation de l'application, et renvoie les
+    ' valeurs trouvées (Nothing pour une absente) pour RemettreEssai. La clef reste : le registre de
+    ' Mono ne rouvre pas une clef effacée puis recréée avec un "\" final.
+    Function NouvelEssai(ByVal Application As String) As Dictionary(Of String, Object)
+        Dim trouvees As New Dictionary(Of String, Object)
         Using clef As RegistryKey = Registry.LocalMachine.CreateSubKey(Cle & Application)
             For Each valeur As String In {"PremUtilisation", "NomUtilisateur", "NumEnregistrement"}
+                trouvees(valeur) = clef.GetValue(valeur)
                 clef.DeleteValue(valeur, False)
+            Next
+        End Using
+        Return trouvees
+    End Function
+
+    ' Remet les valeurs que NouvelEssai avait trouvées ; une valeur absente est effacée à nouveau.
+    Sub RemettreEssai(ByVal Application As String, ByVal trouvees As Dictionary(Of String, Object))
+        Using clef As RegistryKey = Registry.LocalMachine.CreateSubKey(Cle & Application)
+            For Each valeur In trouvees
+                If valeur.Value Is Nothing Then
+                    clef.DeleteValue(valeur.Key, False)
+                Else
+                    clef.SetValue(valeur.Key, valeur.Value)
+                End If
             Next
         End Using
     End Sub

@@ -4,12 +4,16 @@ Imports DraleLin
 
 ' Les appels publics de MaClasse que StopCalories ne fait pas, et les règles dont ils dépendent.
 Public Class MaClasseTests
+    Implements IDisposable
 
     Private ReadOnly Commun As New MaClasse With {.NomApplication = "Essai", .NumVersion = "2.1"}
     Private ReadOnly Astuces As New Collection From {"Un", "Deux", "Trois"}
 
-    Public Sub New()
-        NouvelEssai("Essai")
+    ' Chaque test part d'un essai neuf ; les valeurs trouvées avant sont remises à sa fin.
+    Private ReadOnly Trouvees As Dictionary(Of String, Object) = NouvelEssai("Essai")
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RemettreEssai("Essai", Trouvees)
     End Sub
 
     <Fact>

@@ -4,11 +4,15 @@ Imports DraleLin
 
 ' Les onglets de frmPropos, ouverte par MaClasse.APropos(onglet) comme StopCalories l'ouvre.
 Public Class ProposTests
+    Implements IDisposable
 
     Private ReadOnly Commun As New MaClasse With {.NomApplication = "Essai", .NumVersion = "2.1"}
 
-    Public Sub New()
-        NouvelEssai("Essai")
+    ' Chaque test part d'un essai neuf ; les valeurs trouvées avant sont remises à sa fin.
+    Private ReadOnly Trouvees As Dictionary(Of String, Object) = NouvelEssai("Essai")
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RemettreEssai("Essai", Trouvees)
     End Sub
 
     ' Ouvre l'onglet, passe la fenêtre à lire, puis la ferme par Annuler ; renvoie les messages vus ensuite.

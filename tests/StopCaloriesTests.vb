@@ -4,9 +4,13 @@ Imports StopCalories
 
 ' Les travaux de la fenêtre principale, frmBase, telle que My.Application la crée.
 Public Class StopCaloriesTests
+    Implements IDisposable
 
-    Public Sub New()
-        NouvelEssai("StopCalories")
+    ' Chaque test part d'un essai neuf ; les valeurs trouvées avant sont remises à sa fin.
+    Private ReadOnly Trouvees As Dictionary(Of String, Object) = NouvelEssai("StopCalories")
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RemettreEssai("StopCalories", Trouvees)
     End Sub
 
     <Fact>
