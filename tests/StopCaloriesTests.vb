@@ -138,6 +138,27 @@ Public Class StopCaloriesTests
         End Using
     End Sub
 
+    ' Help.ShowHelp de Mono lance le programme que nomme MONO_HELP_VIEWER (xchm, d'après le README)
+    ' avec le nom du fichier d'aide, relatif au dossier de travail : ici un programme qui les note.
+    <Fact>
+    Sub Aide_OuvreStopCaloriesChmDansLaVisionneuse()
+        Dim journal As String = Path.GetTempFileName()
+        Dim visionneuse As String = Path.GetTempFileName()
+        File.WriteAllText(visionneuse, "#!/bin/sh" & vbLf & "printf '%s\n%s\n' ""$1"" ""$PWD"" > " & journal & vbLf)
+        Process.Start("chmod", "+x " & visionneuse).WaitForExit()
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", visionneuse)
+        Using frm As frmBase = Demarrer()
+            Assert.Empty(Repondre(Sub() frm.mnuAAide.PerformClick()))
+        End Using
+        For attente As Integer = 1 To 100
+            If File.ReadAllText(journal) <> "" Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Dim recu() As String = File.ReadAllLines(journal)
+        Assert.Equal("StopCalories.chm", recu(0))
+        Assert.True(File.Exists(Path.Combine(recu(1), recu(0))), recu(1))
+    End Sub
+
     <Fact>
     Sub Licence_Apres30Jours_PourquoiSEnregistrerPuisTitreNonEnregistre()
         Dim Commun As New MaClasse With {.NomApplication = "StopCalories"}
