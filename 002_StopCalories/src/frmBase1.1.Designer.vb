@@ -389,8 +389,7 @@ Partial Class frmBase
         '
         'HelpProvider
         '
-        Me.HelpProvider.HelpNamespace = "C:\Documents and Settings\Utilisateur\Mes documents\Projets Visual Studio\StopCalories\" & _
-            "bin\StopCalories.chm"
+        Me.HelpProvider.HelpNamespace = "StopCalories.chm"
         '
         'Photo
         '
