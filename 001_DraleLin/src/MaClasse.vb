@@ -232,7 +232,7 @@ Public Class MaClasse
             TypeRegistry(TypeReg)
 
             'Accès à une section de la base de registres
-            MyRegistryObject.CreateSubKey(Clef)
+            MyRegistryObject.CreateSubKey(Clef).Close()
 
         Catch
             Erreur = txt_Erreur("msgCréerClef") & vbLf & Err.Description
