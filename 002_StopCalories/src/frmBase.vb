@@ -50,7 +50,7 @@ Public Class frmBase
     End Sub
 
     '*************************** OK **********************************
-    Private Sub mhuFichQuit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tbQuit.Click, mnuQuit.Click
+    Private Sub mnuFichQuit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tbQuit.Click, mnuQuit.Click
         ' The same as closing: save first, then end at once even if saving failed.
         On Error Resume Next
         SauvegardeRegistre()
