@@ -1,5 +1,4 @@
 Imports Sport
-Imports DraleLin.MaClasse
 
 Public Class frmBase
     Private Commun As New DraleLin.MaClasse
@@ -140,21 +139,18 @@ Public Class frmBase
         Dim msgErreur As String = ""
         Try
             If My.Settings.Sport <> "" Then cmbSport.Text = My.Settings.Sport
-            ' Decimal.Parse uses the current culture. A parse failure skips the sex and location
-            ' restore below.
-            numPoids.Value = Decimal.Parse(My.Settings.Poids)
+            numPoids.Value = My.Settings.Poids
 
-            Dim i As Decimal = Decimal.Parse(My.Settings.Sexe)
             ' Any stored value other than 1 or 2 falls back to Homme.
-            If i = 1 Then
+            If My.Settings.Sexe = 1 Then
                 rdbH.Checked = True
-            ElseIf i = 2 Then
+            ElseIf My.Settings.Sexe = 2 Then
                 rdbF.Checked = True
             Else
                 rdbH.Checked = True
             End If
 
-            Me.Location = My.Settings.Location()
+            Me.Location = My.Settings.Location
 
         Catch
             msgErreur = Commun.txt_Erreur("msgLireRegistre") & vbLf & Err.Description
@@ -169,12 +165,10 @@ Public Class frmBase
             My.Settings.Sport = cmbSport.Text
             My.Settings.Poids = numPoids.Value
 
-            Dim Sexe1 As Boolean = True
-
             ' If neither button is checked, the stored Sexe keeps its previous value.
-            If Sexe1 = rdbH.Checked Then
+            If rdbH.Checked Then
                 My.Settings.Sexe = 1
-            ElseIf Sexe1 = rdbF.Checked Then
+            ElseIf rdbF.Checked Then
                 My.Settings.Sexe = 2
             End If
             My.Settings.Location = Me.Location
@@ -264,7 +258,7 @@ Public Class frmBase
     Private Sub InitControle()
         On Error Resume Next
         ' Message boxes use NomApplication as their caption, so this must run before any of them.
-        Commun.NomApplication = Reflection.Assembly.GetExecutingAssembly.GetName.Name.ToString
+        Commun.NomApplication = Reflection.Assembly.GetExecutingAssembly.GetName.Name
         Commun.NumVersion = Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString
     End Sub
 
@@ -295,8 +289,8 @@ Public Class frmBase
         Dim msgErreur As String = ""
         Try
             Photo.Image = Nothing
-            lblVitesse.Visible() = False
-            numVitesse.Visible() = False
+            lblVitesse.Visible = False
+            numVitesse.Visible = False
             lblResultat.Text = ""
             stbCalorie.Text = ""
             stbSport.Text = ""
@@ -347,16 +341,16 @@ Public Class frmBase
                     Me.Sports = 12
                 Case txt_Donnée(13)
                     Me.Sports = 13
-                    lblVitesse.Visible() = True
+                    lblVitesse.Visible = True
                     lblVitesse.Text = txt_Interface("txtVitesse")
-                    numVitesse.Visible() = True
+                    numVitesse.Visible = True
                 Case txt_Donnée(14)
                     Me.Sports = 14
                 Case txt_Donnée(15)
                     Me.Sports = 15
-                    lblVitesse.Visible() = True
+                    lblVitesse.Visible = True
                     lblVitesse.Text = txt_Interface("txtVitesse")
-                    numVitesse.Visible() = True
+                    numVitesse.Visible = True
                     ' The default speed is applied only when switching into this sport, so a speed
                     ' the user typed survives recalculation. Me.Sports is set first, so the nested
                     ' call raised by the new Value does not reset it again.
@@ -365,9 +359,9 @@ Public Class frmBase
                     Me.Sports = 16
                 Case txt_Donnée(17)
                     Me.Sports = 17
-                    lblVitesse.Visible() = True
+                    lblVitesse.Visible = True
                     lblVitesse.Text = txt_Interface("txtNatation")
-                    numVitesse.Visible() = True
+                    numVitesse.Visible = True
                 Case txt_Donnée(18)
                     Me.Sports = 18
                 Case txt_Donnée(19)
@@ -380,17 +374,17 @@ Public Class frmBase
                     Me.Sports = 22
                 Case txt_Donnée(23)
                     Me.Sports = 23
-                    lblVitesse.Visible() = True
+                    lblVitesse.Visible = True
                     lblVitesse.Text = txt_Interface("txtStepper")
-                    numVitesse.Visible() = True
+                    numVitesse.Visible = True
                 Case txt_Donnée(24)
                     Me.Sports = 24
                 Case txt_Donnée(25)
                     Me.Sports = 25
                 Case txt_Donnée(26)
-                    lblVitesse.Visible() = True
+                    lblVitesse.Visible = True
                     lblVitesse.Text = txt_Interface("txtVitesse")
-                    numVitesse.Visible() = True
+                    numVitesse.Visible = True
                     ' Setting Value raises ValueChanged, which runs this method again through
                     ' SelectedChanged. Me.Sports is still the old number then, so the nested call
                     ' also tries to reset. The value is already 20, so no further event fires.
@@ -407,13 +401,11 @@ Public Class frmBase
             Vitesse = numVitesse.Value
             Durée = numDurée.Value
 
-            Dim Sexe1 As Boolean = True
-
             ' Sexe is 1 when rdbH is checked and 2 when rdbF is checked. It stays 0 when neither
             ' is checked.
-            If Sexe1 = rdbH.Checked Then
+            If rdbH.Checked Then
                 Sexe = 1
-            ElseIf Sexe1 = rdbF.Checked Then
+            ElseIf rdbF.Checked Then
                 Sexe = 2
             End If
 
@@ -441,10 +433,7 @@ Public Class frmBase
         ' A new ResourceManager is built on each call. A missing key gives Nothing, and an
         ' exception gives "".
         Try
-            Dim strMsg As String = ""
-            Dim rm As Resources.ResourceManager
-            strMsg = "StopCalories.msgStopCalories"
-            rm = New Resources.ResourceManager(strMsg, GetType(frmBase).Assembly)
+            Dim rm As New Resources.ResourceManager("StopCalories.msgStopCalories", GetType(frmBase).Assembly)
             txt_Interface = rm.GetString(msg)
         Catch ex As Exception
             Return ""
@@ -454,10 +443,7 @@ Public Class frmBase
     '*************************** OK  **********************************
     Function txt_Donnée(ByVal msg As String) As String
         Try
-            Dim strMsg As String = ""
-            Dim rm As Resources.ResourceManager
-            strMsg = "StopCalories.msgSport"
-            rm = New Resources.ResourceManager(strMsg, GetType(frmBase).Assembly)
+            Dim rm As New Resources.ResourceManager("StopCalories.msgSport", GetType(frmBase).Assembly)
             txt_Donnée = rm.GetString(msg)
         Catch ex As Exception
             Return ""
