@@ -12,9 +12,6 @@ Public Class frmBase
 
 #Region " Evénement : La présence d'un événement signifie que ce cas est géré par le système ou pas encore en place "
 
-#Region " OK "
-
-    '*************************** OK **********************************
     Private Sub MyBase_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Errors are ignored so that closing always ends. Settings are saved before End, because
         ' End stops the program at once.
@@ -23,7 +20,6 @@ Public Class frmBase
         End
     End Sub
 
-    '*************************** OK **********************************
     Private Sub MyBase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim msgErreur As String = ""
         Try
@@ -48,7 +44,6 @@ Public Class frmBase
         End Try
     End Sub
 
-    '*************************** OK **********************************
     Private Sub mnuFichQuit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tbQuit.Click, mnuQuit.Click
         ' The same as closing: save first, then end at once even if saving failed.
         On Error Resume Next
@@ -56,7 +51,6 @@ Public Class frmBase
         End
     End Sub
 
-    '*************************** OK **********************************
     Private Sub mnuOutilPref_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim msgErreur As String = ""
         Try
@@ -70,7 +64,6 @@ Public Class frmBase
         End Try
     End Sub
 
-    '*************************** OK **********************************
     Private Sub mnuEnregistre_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuEcrire.Click, mnuAprpos.Click, mnuEnregistre.Click
         Dim msgErreur As String = ""
         Try
@@ -92,13 +85,11 @@ Public Class frmBase
         End Try
     End Sub
 
-    '*************************** OK **********************************
     Private Sub mnuWeb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuWeb.Click, tbWeb.Click
         On Error Resume Next
         Commun.Connect()
     End Sub
 
-    '*************************** OK **********************************
     Private Sub mnuAideAide_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuAAide.Click, tbHelp.Click
         Dim msgErreur As String = ""
         Try
@@ -109,8 +100,6 @@ Public Class frmBase
             If msgErreur <> "" Then MessageBox.Show(msgErreur, Commun.NomApplication, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
-
-#End Region
 
 #Region " A développer en fonction de l'application "
 
@@ -129,7 +118,6 @@ Public Class frmBase
         End Try
     End Sub
 
-    '*************************** OK  **********************************
     Private Sub CalcCan_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CalcCan.Click
         ' Only the outputs are cleared. The inputs stay, and the next change recomputes.
         EffaceInterface()
@@ -180,7 +168,6 @@ Public Class frmBase
         End Try
     End Sub
 
-    '*************************** OK  **********************************
     Private Sub Internationalisation()
         Dim msgErreur As String = ""
         Try
@@ -222,7 +209,6 @@ Public Class frmBase
         End Try
     End Sub
 
-    '*************************** OK  **********************************
     Private Sub RemplirCombo()
         Dim msgErreur As String = ""
         Try
@@ -254,7 +240,6 @@ Public Class frmBase
 
 #Region " Les fonctions "
 
-    '*************************** OK: N'affiche rien **********************************
     Private Sub InitControle()
         On Error Resume Next
         ' Message boxes use NomApplication as their caption, so this must run before any of them.
@@ -262,7 +247,6 @@ Public Class frmBase
         Commun.NumVersion = Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString
     End Sub
 
-    '*************************** OK: Ne met rien à jour **********************************
     Private Sub InitInterface()
         On Error Resume Next
         Commun.ReLocalise(Me)
@@ -272,7 +256,6 @@ Public Class frmBase
         Internationalisation()
     End Sub
 
-    '*************************** OK  **********************************
     Sub VerifDroit()
         On Error Resume Next
         If Commun.VérifierEnregistrement() = "Restreint" Then
@@ -284,7 +267,6 @@ Public Class frmBase
         End If
     End Sub
 
-    '*************************** InitInterface OK **********************************
     Private Sub EffaceInterface()
         Dim msgErreur As String = ""
         Try
@@ -428,7 +410,6 @@ Public Class frmBase
 
 #Region " Outils : Dépend de l'application "
 
-    '*************************** OK  **********************************
     Function txt_Interface(ByVal msg As String) As String
         ' A new ResourceManager is built on each call. A missing key gives Nothing, and an
         ' exception gives "".
@@ -440,7 +421,6 @@ Public Class frmBase
         End Try
     End Function
 
-    '*************************** OK  **********************************
     Function txt_Donnée(ByVal msg As String) As String
         Try
             Dim rm As New Resources.ResourceManager("StopCalories.msgSport", GetType(frmBase).Assembly)
@@ -450,7 +430,6 @@ Public Class frmBase
         End Try
     End Function
 
-    '*************************** OK  **********************************
     Private Function Calorie(ByVal Sport As String, ByVal Sexe As Integer, ByVal Poids As Decimal, ByVal Vitesse As Decimal, ByVal Durée As Decimal) As Decimal
         Dim Result As Decimal
         Dim Ratio As Decimal
