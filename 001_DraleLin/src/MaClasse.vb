@@ -97,11 +97,11 @@ Public Class MaClasse
     End Sub
 
     'Récupère les erreurs
-    Function txt_Erreur(ByVal Err As String) As String
+    Function txt_Erreur(ByVal msg As String) As String
 
         Dim Erreur As ResourceManager = New ResourceManager("DraleLin.MsgCommuns", GetType(frmPropos).Assembly)
-        If Erreur.GetString(Err) Is Nothing Then Erreur = New ResourceManager("DraleLin.MsgMaClasse", GetType(frmPropos).Assembly)
-        Return Erreur.GetString(Err)
+        If Erreur.GetString(msg) Is Nothing Then Erreur = New ResourceManager("DraleLin.MsgMaClasse", GetType(frmPropos).Assembly)
+        Return Erreur.GetString(msg)
 
     End Function
 
@@ -113,12 +113,8 @@ Public Class MaClasse
         Try
             Dim AppliRegKey As RegistryKey
             Dim objKey As String
-            Dim objValue As String
-            Dim WK As String
 
-            WK = "CurrentUser"
             objKey = "Software\Microsoft\Windows\CurrentVersion\Run"
-            objValue = Application.ExecutablePath
 
             'Accès à une section de la base de registres
             AppliRegKey = Registry.CurrentUser.OpenSubKey(objKey, True)
@@ -140,11 +136,8 @@ Public Class MaClasse
         Dim objKey As String
         Dim erreur As String = ""
         Dim AppliRegKey As RegistryKey
-        Dim objValue As String
 
-        Dim TypeReg As String = "CurrentUser"
         objKey = "Software\Microsoft\Windows\CurrentVersion\Run"
-        objValue = Application.ExecutablePath
 
         Try
             'Accès à une section de la base de registres
@@ -340,7 +333,7 @@ Public Class MaClasse
     Private Function GetKeyFromString(ByVal KeyString As String)
 
         Dim Erreur As String = ""
-        Dim i As Object = ""
+        Dim i As Integer
         Try
             i = InStrRev(KeyString, "\")        ' Find position of substring.
             If i = 0 Then
@@ -356,13 +349,11 @@ Public Class MaClasse
             End If
         End Try
 
-        GetKeyFromString = GetKeyFromString
-
     End Function
 
     Private Function GetSubKeyFromString(ByVal KeyString As String)
         Dim Erreur As String = ""
-        Dim i As Object = ""
+        Dim i As Integer
 
 
         Try
@@ -379,8 +370,6 @@ Public Class MaClasse
                 MessageBox.Show(Erreur, NomApplication, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         End Try
-
-        GetSubKeyFromString = GetSubKeyFromString
 
     End Function
 
