@@ -40,7 +40,7 @@ Partial Class frmPropos
         Me.grbPourquoi = New System.Windows.Forms.GroupBox()
         Me.lblDurée = New System.Windows.Forms.Label()
         Me.txtPourquoi = New System.Windows.Forms.RichTextBox()
-        Me.tbLicence = New System.Windows.Forms.TabPage()
+        Me.tpLicence = New System.Windows.Forms.TabPage()
         Me.grbLicence = New System.Windows.Forms.GroupBox()
         Me.txtBoitePerso = New System.Windows.Forms.RichTextBox()
         Me.tpEcrire = New System.Windows.Forms.TabPage()
@@ -78,7 +78,7 @@ Partial Class frmPropos
         CType(Me.pctMoi, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tpPourquoi.SuspendLayout()
         Me.grbPourquoi.SuspendLayout()
-        Me.tbLicence.SuspendLayout()
+        Me.tpLicence.SuspendLayout()
         Me.grbLicence.SuspendLayout()
         Me.tpEcrire.SuspendLayout()
         Me.grbEcrire.SuspendLayout()
@@ -110,7 +110,7 @@ Partial Class frmPropos
         '
         Me.tb.Controls.Add(Me.tpPropos)
         Me.tb.Controls.Add(Me.tpPourquoi)
-        Me.tb.Controls.Add(Me.tbLicence)
+        Me.tb.Controls.Add(Me.tpLicence)
         Me.tb.Controls.Add(Me.tpEcrire)
         Me.tb.Controls.Add(Me.tpEnregistre)
         Me.tb.Dock = System.Windows.Forms.DockStyle.Top
@@ -287,15 +287,15 @@ Partial Class frmPropos
         Me.txtPourquoi.TabIndex = 1
         Me.txtPourquoi.Text = ""
         '
-        'tbLicence
+        'tpLicence
         '
-        Me.tbLicence.Controls.Add(Me.grbLicence)
-        Me.tbLicence.ImageIndex = 2
-        Me.tbLicence.Location = New System.Drawing.Point(4, 23)
-        Me.tbLicence.Name = "tbLicence"
-        Me.tbLicence.Size = New System.Drawing.Size(457, 307)
-        Me.tbLicence.TabIndex = 2
-        Me.tbLicence.Text = "Licence"
+        Me.tpLicence.Controls.Add(Me.grbLicence)
+        Me.tpLicence.ImageIndex = 2
+        Me.tpLicence.Location = New System.Drawing.Point(4, 23)
+        Me.tpLicence.Name = "tpLicence"
+        Me.tpLicence.Size = New System.Drawing.Size(457, 307)
+        Me.tpLicence.TabIndex = 2
+        Me.tpLicence.Text = "Licence"
         '
         'grbLicence
         '
@@ -596,7 +596,7 @@ Partial Class frmPropos
         Me.tpPourquoi.ResumeLayout(False)
         Me.grbPourquoi.ResumeLayout(False)
         Me.grbPourquoi.PerformLayout()
-        Me.tbLicence.ResumeLayout(False)
+        Me.tpLicence.ResumeLayout(False)
         Me.grbLicence.ResumeLayout(False)
         Me.tpEcrire.ResumeLayout(False)
         Me.grbEcrire.ResumeLayout(False)
@@ -613,7 +613,7 @@ Partial Class frmPropos
     Friend WithEvents tb As System.Windows.Forms.TabControl
     Friend WithEvents tpPropos As System.Windows.Forms.TabPage
     Friend WithEvents tpPourquoi As System.Windows.Forms.TabPage
-    Friend WithEvents tbLicence As System.Windows.Forms.TabPage
+    Friend WithEvents tpLicence As System.Windows.Forms.TabPage
     Friend WithEvents tpEcrire As System.Windows.Forms.TabPage
     Friend WithEvents tpEnregistre As System.Windows.Forms.TabPage
     Friend WithEvents grbPropos As System.Windows.Forms.GroupBox

@@ -172,9 +172,9 @@ Public Class frmPropos
             grbLicence.Text = txt_Interface("txtLicenceC")
             ' annexe
             ToolTip.SetToolTip(txtBoitePerso, txt_Interface("toolLicence"))
-            ToolTip.SetToolTip(tbLicence, txt_Interface("toolLicence"))
+            ToolTip.SetToolTip(tpLicence, txt_Interface("toolLicence"))
             HelpProvider.SetHelpString(txtBoitePerso, txt_Interface("hlpLicence"))
-            HelpProvider.SetHelpString(tbLicence, txt_Interface("hlpLicence"))
+            HelpProvider.SetHelpString(tpLicence, txt_Interface("hlpLicence"))
 
             tb.TabPages.Item(3).Text = txt_Interface("txtEcrire")
             ' Ecrire
