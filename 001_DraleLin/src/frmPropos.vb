@@ -284,15 +284,10 @@ Public Class frmPropos
     ''' </summary>
     Public Function txt_Interface(ByVal msg As String) As String
         Try
-            Dim msgloca As String = ""
-            Dim MaRes As System.Resources.ResourceManager
-            Dim nomRes As String = ""
             ' This name must match the root namespace plus the resource file name, or every lookup
             ' fails.
-            nomRes = "DraleLin.MsgAPropos"
-            MaRes = New Resources.ResourceManager(nomRes, GetType(frmPropos).Assembly)
-            msgloca = MaRes.GetString(msg)
-            Return msgloca
+            Dim MaRes As New Resources.ResourceManager("DraleLin.MsgAPropos", GetType(frmPropos).Assembly)
+            Return MaRes.GetString(msg)
         Catch ex As Exception
             Return ""
         End Try

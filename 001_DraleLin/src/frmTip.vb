@@ -94,10 +94,7 @@ Public Class frmTip
   
     Public Function txt_Interface(ByVal msg As String) As String
         Try
-            Dim rm As ResourceManager
-            Dim [nameSpace] As String = ""
-            [nameSpace] = "DraleLin.MsgAstuces"
-            rm = New ResourceManager([nameSpace], GetType(frmTip).Assembly)
+            Dim rm As New ResourceManager("DraleLin.MsgAstuces", GetType(frmTip).Assembly)
 
             ' An unknown key returns Nothing, while an exception leaves an empty string.
             txt_Interface = rm.GetString(msg)
